@@ -1,0 +1,6 @@
+Public Class DealInsuranceSetupsGetResponse
+    ''' <summary>
+    ''' Stays Nothing until assigned, so check for Nothing before reading it.
+    ''' </summary>
+    Public Property Response As DealInsuranceSetups
+End Class

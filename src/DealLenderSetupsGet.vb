@@ -1,0 +1,11 @@
+Imports ServiceStack.ServiceHost
+
+Public Class DealLenderSetupsGet
+    Implements IReturn(Of DealLenderSetupsGetResponse)
+
+    Public Property SerialNumber As String
+    ''' <summary>
+    ''' Nullable, so it stays Nothing when the caller sends no change date.
+    ''' </summary>
+    Public Property ModifiedSince As DateTime?
+End Class

@@ -1,0 +1,6 @@
+Public Class DealProtectionSetupsGetResponse
+    ''' <summary>
+    ''' Stays Nothing until assigned, so check for Nothing before reading it.
+    ''' </summary>
+    Public Property Response As DealProtectionSetups
+End Class

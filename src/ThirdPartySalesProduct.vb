@@ -1,0 +1,30 @@
+''' <summary>
+''' Purpose is to allow entity framework to select this data from ThirdPartySales and ThirdParty tables, since ThirdPartySales doesn't have the provider... Was previously being done raw SQL. Sucked, did not care that this ended up returning an empty object
+''' </summary>
+Public Class ThirdPartySalesProduct
+
+    Public Sub New()
+        ' Every string starts empty, so an instance with no matching data still returns "" rather
+        ' than Nothing.
+        _thirdPartySource = String.Empty
+        _thirdPartyID = String.Empty
+        _provider = String.Empty
+        _thirdPartyCode = String.Empty
+        _title = String.Empty
+        _description = String.Empty
+        _Content = String.Empty
+    End Sub
+
+
+    Public Property ThirdPartySource As String
+    Public Property ThirdPartyID As String
+    Public Property Provider As String
+    Public Property ThirdPartyCode As String
+    Public Property Title As String
+    Public Property Description As String
+    ''' <summary>
+    ''' VB names are case-insensitive, so the _Content assigned in the constructor is this
+    ''' property's backing field.
+    ''' </summary>
+    Public Property content As String
+End Class
