@@ -160,3 +160,6 @@ Public Class DealTrade
   Public Property OwnershipType As String = String.Empty
   Public Property HasMaxTradeCredit As Boolean = False
 End Class
+
+Public Class LienHolderInfo
+End Class

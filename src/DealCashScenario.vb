@@ -8,3 +8,6 @@ Public Class DealCashScenario
   Public Property DueOnDelivery As Decimal = 0
   Public Property BankInfo As DealBankInfo = New DealBankInfo
 End Class
+
+Public Class DealBankInfo
+End Class

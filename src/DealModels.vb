@@ -137,3 +137,6 @@ Public Class DealFee
   Public Property GrossType As String = String.Empty
   Public Property OEMType As String = ""
 End Class
+
+Public Class DealTagInfo
+End Class

@@ -146,3 +146,6 @@ Public Class Employee
     Public Property RateType As String
 
 End Class
+
+Public Class DealershipPhoneNumber
+End Class

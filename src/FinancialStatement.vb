@@ -19,3 +19,6 @@ Public Class FinancialStatement
     Public Property Lines As New List(Of FinancialStatementLine)
 
 End Class
+
+Public Class FinancialStatementLine
+End Class

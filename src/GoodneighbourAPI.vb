@@ -1,16 +1,16 @@
 ''' <summary>
 ''' Hidden from metadata and carries no fields.
 ''' </summary>
-<ServiceStack.ServiceHost.Restrict(VisibilityTo:=ServiceStack.ServiceHost.EndpointAttributes.None)>
+<Restrict(VisibilityTo:=EndpointAttributes.None)>
 Public Class PingProcess
-    Implements ServiceStack.ServiceHost.IReturn(Of Confirmation)
+    Implements IReturn(Of Confirmation)
 End Class
 
 ''' <summary>
 ''' No Restrict attribute, so metadata lists it normally.
 ''' </summary>
 Public Class OnlinePaymentChange
-    Implements ServiceStack.ServiceHost.IReturn(Of Confirmation)
+    Implements IReturn(Of Confirmation)
     Public Property SerialNumber() As String
     Public Property OnlinePayment() As OnlinePayment
 End Class

@@ -4,7 +4,7 @@ Imports ServiceStack.ServiceHost
 ''' <summary>
 ''' This hides the request from ServiceStack's metadata pages. It does not restrict who can call it.
 ''' </summary>
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class ToDoDocumentSetupsUpload
   Implements IReturn(Of Confirmation)
 
@@ -26,7 +26,7 @@ Public Class ToDoDocumentSetupsUpload
 
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class ToDoCountGet
   Implements IReturn(Of Integer)
 
@@ -52,7 +52,7 @@ Public Class ToDoCountGet
 
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class ToDoGet
   Implements IReturn(Of ToDoGetResponse)
 
@@ -87,7 +87,7 @@ Public Class ToDoGetResponse
 
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class ToDoChange
   Implements IReturn(Of Confirmation)
   Public Sub New()
@@ -99,7 +99,7 @@ Public Class ToDoChange
   Public Property IsAsynchronous As Boolean
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class ToDoSave
   Implements IReturn(Of Confirmation)
   Public Sub New()
@@ -109,7 +109,7 @@ Public Class ToDoSave
   Public Property ToDoInfo As ToDo
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class ToDoTransfer
   Implements IReturn(Of Confirmation)
 
@@ -121,7 +121,7 @@ Public Class ToDoTransfer
 
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class ToDoUpload
   Implements IReturn(Of Confirmation)
 
@@ -168,7 +168,7 @@ Public Class TransportationGetResponse
   Public Property Transportations As List(Of Transportation)
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class TransportationSave
   Implements IReturn(Of Confirmation)
   Public Sub New()
@@ -179,7 +179,7 @@ Public Class TransportationSave
   Public Property TransportationInfo As Transportation
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class TransportationUpload
   Implements IReturn(Of Confirmation)
   ''' <summary>
@@ -201,7 +201,7 @@ Public Class TransportationUpload
   Public Property TransportationSaves As List(Of Transportation)
   Public Property TransportationDeletes As List(Of Transportation)
 End Class
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class UpCountGet
   Implements IReturn(Of Integer)
 
@@ -238,7 +238,7 @@ Public Class VehicleColorMaintenanceGetResponse
   Public Property Colors As List(Of VehicleColorMaintenance)
 End Class
 
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class VehicleColorMaintenanceSave
   Implements IReturn(Of Confirmation)
 
@@ -250,7 +250,7 @@ Public Class VehicleColorMaintenanceSave
   Public Property Color As VehicleColorMaintenance
   Public Property TriggeringSerialNumber As String
 End Class
-<ServiceStack.ServiceHost.RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
+<RestrictAttribute(VisibilityTo:=EndpointAttributes.None)>
 Public Class VehicleColorMaintenanceUpload
   Implements IReturn(Of Confirmation)
   Public Sub New()

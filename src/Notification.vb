@@ -2,7 +2,7 @@
 ''' VisibilityTo None keeps this type out of the ServiceStack metadata pages, though it is still
 ''' used as a data contract.
 ''' </summary>
-<ServiceStack.ServiceHost.Restrict(VisibilityTo:=ServiceStack.ServiceHost.EndpointAttributes.None)>
+<Restrict(VisibilityTo:=EndpointAttributes.None)>
 Public Class Notification
     Public Enum NotificationTypes
         InboundCall

@@ -64,3 +64,6 @@ Public Class PartsInventory
 
 	Property NextSupersessionPart As Nullable(Of System.Guid)
 End Class
+
+Public Class PartsInventorySalesHit
+End Class

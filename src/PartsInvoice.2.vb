@@ -118,3 +118,6 @@ Public Class PartCoupon
     Public Property Amount As Decimal
 
 End Class
+
+Public Class PartsInvoiceShippingAddress
+End Class

@@ -3,7 +3,7 @@
 ''' metadata pages.
 ''' </summary>
 Public Class PartsShipmentGet
-    Implements ServiceStack.ServiceHost.IReturn(Of PartsShipmentGetResponse)
+    Implements IReturn(Of PartsShipmentGetResponse)
 
     Public Sub New()
         ' Only ShipmentNumber gets a default, while SerialNumber and both date bounds stay

@@ -1,18 +1,18 @@
 ''' <summary>
 ''' The metadata pages list this message only for internal network requests.
 ''' </summary>
-<ServiceStack.ServiceHost.Restrict(VisibilityTo:=ServiceStack.ServiceHost.EndpointAttributes.InternalNetworkAccess)>
+<Restrict(VisibilityTo:=EndpointAttributes.InternalNetworkAccess)>
 Public Class PartPriceCodeSave
-    Implements ServiceStack.ServiceHost.IReturn(Of Confirmation)
+    Implements IReturn(Of Confirmation)
     Public Property PartPriceCodesInfo() As PartPriceCode = New PartPriceCode
 End Class
 
 ''' <summary>
 ''' VisibilityTo None keeps this message off the metadata pages.
 ''' </summary>
-<ServiceStack.ServiceHost.Restrict(VisibilityTo:=ServiceStack.ServiceHost.EndpointAttributes.None)>
+<Restrict(VisibilityTo:=EndpointAttributes.None)>
 Public Class PartPriceCodeGet
-    Implements ServiceStack.ServiceHost.IReturn(Of PartsPriceCodeGetResponse)
+    Implements IReturn(Of PartsPriceCodeGetResponse)
     Public Property SerialNumber As String
     Public Property PartPriceCodeID As Guid = Guid.Empty
     Public Property Code As String = String.Empty
@@ -27,9 +27,9 @@ Public Class PartsPriceCodeGetResponse
     Public Property PartPriceCodes As List(Of PartPriceCode)
 End Class
 
-<ServiceStack.ServiceHost.Restrict(VisibilityTo:=ServiceStack.ServiceHost.EndpointAttributes.None)>
+<Restrict(VisibilityTo:=EndpointAttributes.None)>
 Public Class PartPriceCodeUpload
-    Implements ServiceStack.ServiceHost.IReturn(Of Confirmation)
+    Implements IReturn(Of Confirmation)
 
     Public Property MessageId() As Integer = -1
     Public Property IsAsynchronous As Boolean = True

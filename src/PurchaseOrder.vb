@@ -30,3 +30,9 @@ Public Class PurchaseOrder
     ''' </summary>
     Public Property PONumber As String = String.Empty
 End Class
+
+Public Class PurchaseOrderLine
+End Class
+
+Public Class PurchaseOrderShippingAddress
+End Class

@@ -3,7 +3,7 @@
 ''' access modifier but is still Public, the VB default for properties.
 ''' </summary>
 Public Class RepairOrderGet
-    Implements ServiceStack.ServiceHost.IReturn(Of RepairOrderGetResponse)
+    Implements IReturn(Of RepairOrderGetResponse)
 
     ''' <summary>
     ''' Single-value filters default to Guid.Empty or empty strings, while SerialNumber, both

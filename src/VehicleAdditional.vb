@@ -29,6 +29,9 @@ Public Class VehicleInformationProcessResponseCampaign
   Public Property HasData As Boolean = False
 
 End Class
+
+Public Class VehicleInformationProcessResponseCampaignItem
+End Class
 #End Region
 
 #Region " VEHICLE INFORMATION RESPONSE - WARRANTY OBJECT "
@@ -37,6 +40,9 @@ Public Class VehicleInformationProcessResponseWarranty
   Public Property Items As New List(Of VehicleInformationProcessResponseWarrantyItem)
   Public Property HasData As Boolean = False
 
+End Class
+
+Public Class VehicleInformationProcessResponseWarrantyItem
 End Class
 #End Region
 
@@ -47,6 +53,9 @@ Public Class VehicleInformationProcessResponseServiceContract
   Public Property HasData As Boolean = False
 
 End Class
+
+Public Class VehicleInformationProcessResponseServiceContractItem
+End Class
 #End Region
 
 #Region " VEHICLE INFORMATION RESPONSE - OPTION OBJECT "
@@ -55,6 +64,9 @@ Public Class VehicleInformationProcessResponseOption
   Public Property Items As New List(Of VehicleInformationProcessResponseOptionItem)
   Public Property HasData As Boolean = False
 
+End Class
+
+Public Class VehicleInformationProcessResponseOptionItem
 End Class
 #End Region
 

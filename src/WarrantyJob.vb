@@ -97,3 +97,9 @@ Public Class WarrantyJob
     Public Property AddedOperation As Boolean = 0
     Public Property AfterWarrantyAssistance As Boolean = 0
 End Class
+
+Public Class WarrantyMaterialLine
+End Class
+
+Public Class WarrantyMiscellaneousLine
+End Class

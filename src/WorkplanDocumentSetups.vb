@@ -238,3 +238,7 @@ Public Class WorkplanDocumentSetups
     End Property
 
 End Class
+
+Public Class IncludesNewLinesAttribute
+    Inherits System.Attribute
+End Class
