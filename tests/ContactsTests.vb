@@ -13,4 +13,11 @@ Public Class ContactsTests
         Assert.IsAssignableFrom(Of IReturn(Of Confirmation))(upload)
     End Sub
 
+    <Fact>
+    Public Sub ReadingAnIdWithoutSerialNumberThrows()
+        Dim contact = JsonSerializer.DeserializeFromString(Of Contact)("{}")
+
+        Assert.Throws(Of NullReferenceException)(Function() contact.Id)
+    End Sub
+
 End Class
