@@ -2,8 +2,8 @@ Public Class Activity
 
     Public ReadOnly Property Id() As String
         Get
-            ' SerialNumber has no default here, so Id throws until it is set.
-            Return SerialNumber.ToLower & "/" & ActivityId.ToString.ToLower
+            ' SerialNumber has no default here, so Id starts with "/" until it is set.
+            Return SerialNumber?.ToLower & "/" & ActivityId.ToString.ToLower
         End Get
     End Property
 

@@ -11,9 +11,9 @@ Public Class Appointment
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            ' SerialNumber must be set before Id is read, or ToLower throws. For serial "DLR01"
+            ' Until SerialNumber is set, Id starts with "/". For serial "DLR01"
             ' the result is "dlr01/" followed by the lowercase hyphenated Guid.
-            Return SerialNumber.ToLower() & "/" & AppointmentId.ToString().ToLower()
+            Return SerialNumber?.ToLower() & "/" & AppointmentId.ToString().ToLower()
         End Get
     End Property
 

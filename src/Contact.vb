@@ -8,9 +8,9 @@ Public Class Contact
 
     Public ReadOnly Property Id As String
         Get
-            ' Throws if SerialNumber is Nothing, since it has no default. Guid.ToString already
+            ' Starts with "/" while SerialNumber is Nothing, its default. Guid.ToString already
             ' yields lower case, so serial "AB12" gives "ab12/" followed by the contact GUID.
-            Return SerialNumber.ToLower() + "/" + ContactId.ToString.ToLower()
+            Return SerialNumber?.ToLower() + "/" + ContactId.ToString.ToLower()
         End Get
     End Property
     Public Property ContactId As Guid

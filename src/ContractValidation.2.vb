@@ -6,9 +6,9 @@ Imports System
 Public Class ContractValidation
     Public ReadOnly Property Id As String
         Get
-            ' Keyed by DealId, not BodId, so there is one record per deal and dealer. This throws
-            ' if SerialNumber is Nothing.
-            Return SerialNumber.ToLower() + "/" + DealId.ToString.ToLower()
+            ' Keyed by DealId, not BodId, so there is one record per deal and dealer. It starts
+            ' with "/" if SerialNumber is Nothing.
+            Return SerialNumber?.ToLower() + "/" + DealId.ToString.ToLower()
         End Get
     End Property
 

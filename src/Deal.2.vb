@@ -11,9 +11,9 @@ Public Class Deployment
     Public ReadOnly Property Id As String
         Get
             ' The key is the lowercase primary serial, a slash, then the lowercase Guid text.
-            ' For example, "AB12" gives "ab12/" followed by the 36-character Guid. It throws
-            ' when PrimarySerialNumber is Nothing.
-            Return (Me.PrimarySerialNumber.ToLower + "/" + CStr(Me.DeploymentId.ToString().ToLower))
+            ' For example, "AB12" gives "ab12/" followed by the 36-character Guid. It starts
+            ' with "/" when PrimarySerialNumber is Nothing.
+            Return (Me.PrimarySerialNumber?.ToLower + "/" + CStr(Me.DeploymentId.ToString().ToLower))
         End Get
     End Property
     Public Property DeploymentId As Guid
@@ -32,9 +32,9 @@ Public Class DealProtectionSetups
     End Sub
     Public ReadOnly Property Id As String
         Get
-            ' Lowercasing makes "AB12" and "ab12" share one Id. It throws when SerialNumber is
+            ' Lowercasing makes "AB12" and "ab12" share one Id. It is Nothing when SerialNumber is
             ' Nothing.
-            Return Me.SerialNumber.ToLower
+            Return Me.SerialNumber?.ToLower
         End Get
     End Property
     Public Property SerialNumber As String
@@ -62,7 +62,7 @@ Public Class DealSaleTypesSetups
     Public ReadOnly Property Id As String
         Get
             ' Same lowercase serial key as the protection setups.
-            Return Me.SerialNumber.ToLower
+            Return Me.SerialNumber?.ToLower
         End Get
     End Property
     Public Property SerialNumber As String
@@ -85,7 +85,7 @@ Public Class DealSourceSetups
     Public ReadOnly Property Id As String
         Get
             ' Same lowercase serial key as the protection setups.
-            Return Me.SerialNumber.ToLower
+            Return Me.SerialNumber?.ToLower
         End Get
     End Property
     Public Property SerialNumber As String
@@ -110,7 +110,7 @@ Public Class DealStatusSetups
     Public ReadOnly Property Id As String
         Get
             ' Same lowercase serial key as the protection setups.
-            Return Me.SerialNumber.ToLower
+            Return Me.SerialNumber?.ToLower
         End Get
     End Property
     Public Property SerialNumber As String
@@ -137,7 +137,7 @@ Public Class DealTaxStructureSetups
     Public ReadOnly Property Id As String
         Get
             ' Same lowercase serial key as the protection setups.
-            Return Me.SerialNumber.ToLower
+            Return Me.SerialNumber?.ToLower
         End Get
     End Property
     Public Property SerialNumber As String
@@ -159,7 +159,7 @@ Public Class DealWarrantySetups
     Public ReadOnly Property Id As String
         Get
             ' Same lowercase serial key as the protection setups.
-            Return Me.SerialNumber.ToLower
+            Return Me.SerialNumber?.ToLower
         End Get
     End Property
     Public Property SerialNumber As String

@@ -4,11 +4,11 @@ Imports System.Collections.Generic
 Public Class DealAccessorySetups
     ''' <summary>
     ''' Serials that differ only in case give the same Id, e.g. "AB12" and "ab12" both give
-    ''' "ab12"; throws if SerialNumber is Nothing.
+    ''' "ab12"; Nothing if SerialNumber is Nothing.
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return SerialNumber.ToLower
+            Return SerialNumber?.ToLower
         End Get
     End Property
     Public Class Accessory

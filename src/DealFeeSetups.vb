@@ -7,9 +7,9 @@ Public Class DealFeeSetups
     ''' <returns>Dealer's serial number in lower case</returns>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException until SerialNumber is set. The current culture decides
+            ' Nothing until SerialNumber is set. The current culture decides
             ' the lower-casing.
-            Return SerialNumber.ToLower()
+            Return SerialNumber?.ToLower()
         End Get
     End Property
 

@@ -7,8 +7,8 @@ Public Class DealLenderSetups
     ''' <returns>Dealer's serial number in lower case</returns>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException until SerialNumber is set.
-            Return SerialNumber.ToLower()
+            ' Nothing until SerialNumber is set.
+            Return SerialNumber?.ToLower()
         End Get
     End Property
 

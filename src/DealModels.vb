@@ -23,10 +23,10 @@ End Class
 Public Class Deal
   Public ReadOnly Property Id As String
     Get
-      ' Reading Id throws when SerialNumber is Nothing, so SerialNumber must be set first. Both
+      ' Id starts with "/" when SerialNumber is Nothing, so SerialNumber must be set first. Both
       ' parts are lowercased, so serial "Lot7" yields "lot7/" followed by the lowercase Guid text,
       ' whatever case the serial arrived in.
-      Return SerialNumber.ToLower + "/" + DealId.ToString.ToLower
+      Return SerialNumber?.ToLower + "/" + DealId.ToString.ToLower
     End Get
   End Property
   Public Property DealId As Guid

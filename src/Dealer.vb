@@ -7,10 +7,10 @@ Public Class Dealer
     ''' <returns>Dealer's serial number in lower case</returns>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException while SerialNumber is Nothing, which it is after the
+            ' Nothing while SerialNumber is Nothing, which it is after the
             ' constructor. ToLower uses the current culture, and serials differing only in case
             ' share one Id.
-            Return SerialNumber.ToLower()
+            Return SerialNumber?.ToLower()
         End Get
     End Property
 

@@ -5,7 +5,7 @@
 Public Class DealershipClosedDate
     Public ReadOnly Property Id As String
         Get
-            Return SerialNumber.ToLower() & "/" & DealershipClosedDateId.ToString().ToLower()
+            Return SerialNumber?.ToLower() & "/" & DealershipClosedDateId.ToString().ToLower()
         End Get
     End Property
 

@@ -11,10 +11,10 @@ Public Class Employee
     <Compute>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException when SerialNumber is Nothing. Serial "AB12" gives
+            ' Starts with "/" when SerialNumber is Nothing. Serial "AB12" gives
             ' "ab12/" plus the 36-character lowercase Guid, so the same serial in any casing
             ' yields the same Id.
-            Return SerialNumber.ToLower() + "/" + EmployeeId.ToString().ToLower()
+            Return SerialNumber?.ToLower() + "/" + EmployeeId.ToString().ToLower()
         End Get
     End Property
 

@@ -1,9 +1,9 @@
 Public Class EmployeeLogin
     Public ReadOnly Property Id As String
         Get
-            ' Throws if SerialNumber is Nothing. For serial "AB12" the Id looks like
+            ' Starts with "/" if SerialNumber is Nothing. For serial "AB12" the Id looks like
             ' "ab12/3f2504e0-4f89-11d3-9a0c-0305e82c3301".
-            Return Me.SerialNumber.ToLower() + "/" + Me.EmployeeId.ToString().ToLower()
+            Return Me.SerialNumber?.ToLower() + "/" + Me.EmployeeId.ToString().ToLower()
         End Get
     End Property
 

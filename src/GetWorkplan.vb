@@ -2,9 +2,9 @@ Public Class WorkplanReminderContact
     Public ReadOnly Property Id As String
         Get
             ' Serial is lowercased so serials differing only in case give the same key. A Nothing
-            ' SerialNumber throws here. Example: "AB12" gives "ab12/" plus the 36-character
+            ' SerialNumber leaves "/" first. Example: "AB12" gives "ab12/" plus the 36-character
             ' hyphenated GUID.
-            Return SerialNumber.ToLower() & "/" & ReminderId.ToString
+            Return SerialNumber?.ToLower() & "/" & ReminderId.ToString
         End Get
     End Property
 
@@ -34,7 +34,7 @@ Public Class WorkplanReminder
         Get
             ' Built the same way as WorkplanReminderContact.Id, so both types give one key per
             ' reminder.
-            Return SerialNumber.ToLower() & "/" & ReminderId.ToString
+            Return SerialNumber?.ToLower() & "/" & ReminderId.ToString
         End Get
     End Property
 

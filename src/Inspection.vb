@@ -2,11 +2,11 @@ Imports System.Collections.Generic
 Public Class Inspection
   ''' <summary>
   ''' Composite key: a serial "DLR01" gives "dlr01/&lt;guid&gt;". Serial numbers that differ only by
-  ''' case share an Id. Reading it throws when SerialNumber is Nothing.
+  ''' case share an Id. It starts with "/" when SerialNumber is Nothing.
   ''' </summary>
   Public ReadOnly Property Id As String
     Get
-      Return SerialNumber.ToLower & "/" & InspectionId.ToString.ToLower
+      Return SerialNumber?.ToLower & "/" & InspectionId.ToString.ToLower
     End Get
   End Property
   Public Property InspectionId As Guid

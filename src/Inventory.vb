@@ -5,9 +5,9 @@ Public Class Vehicle
     Public ReadOnly Property Id As String
         Get
             ' Lowercases both parts so the key does not depend on case. A null SerialNumber
-            ' throws NullReferenceException here. Example: "AB12" with a Guid gives "ab12/"
+            ' leaves "/" first. Example: "AB12" with a Guid gives "ab12/"
             ' followed by the Guid text.
-            Return Me.SerialNumber.ToLower() + "/" + Me.VehicleId.ToString().ToLower()
+            Return Me.SerialNumber?.ToLower() + "/" + Me.VehicleId.ToString().ToLower()
         End Get
     End Property
     ''' <summary>

@@ -7,11 +7,11 @@ Public Class LabourPriceCode
   End Sub
   ''' <summary>
   ''' Same key form as the other models: the lowercased serial, a slash, then the lowercased
-  ''' LabourPriceCodeId. Throws if SerialNumber is Nothing.
+  ''' LabourPriceCodeId. Starts with "/" if SerialNumber is Nothing.
   ''' </summary>
   Public ReadOnly Property Id As String
     Get
-      Return SerialNumber.ToLower & "/" & LabourPriceCodeId.ToString.ToLower
+      Return SerialNumber?.ToLower & "/" & LabourPriceCodeId.ToString.ToLower
     End Get
   End Property
   Public Property SerialNumber As String

@@ -1,7 +1,7 @@
 Public Class LostSale
   Public ReadOnly Property Id As String
     Get
-      Return SerialNumber.ToLower & "/" & LostSaleId.ToString.ToLower
+      Return SerialNumber?.ToLower & "/" & LostSaleId.ToString.ToLower
     End Get
   End Property
   Public Property LostSaleId As Guid

@@ -4,7 +4,7 @@ Public Class Lot
   ''' </summary>
   Public ReadOnly Property Id As String
     Get
-      Return SerialNumber.ToLower & "/" & LotId.ToString.ToLower
+      Return SerialNumber?.ToLower & "/" & LotId.ToString.ToLower
     End Get
   End Property
   Public Property SerialNumber As String

@@ -2,11 +2,11 @@ Public Class MenuPackage
     ''' <summary>
     ''' Derived key made of the lowercased SerialNumber, "/", and the lowercased MenuPackageId.
     ''' For example, SerialNumber "ABC" gives "abc/" followed by the Guid text. Serial numbers
-    ''' that differ only in case give the same Id. A Nothing SerialNumber throws on read.
+    ''' that differ only in case give the same Id. A Nothing SerialNumber leaves "/" first.
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return SerialNumber.ToLower & "/" & MenuPackageId.ToString.ToLower
+            Return SerialNumber?.ToLower & "/" & MenuPackageId.ToString.ToLower
         End Get
     End Property
 

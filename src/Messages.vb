@@ -227,8 +227,8 @@ Public Class ThirdPartyGetResponse
         Get
             ' Tuple equality compares both items by value, so subscribers sharing the same
             ' SerialNumber and DealershipName pair land in one group. The grouping is rebuilt
-            ' on each read. It throws if ThirdPartyList is Nothing.
-            Return ThirdPartyList.GroupBy(Function(x) Tuple.Create(Of String, String)(x.SerialNumber, x.DealershipName), Function(x) x)
+            ' on each read. It is Nothing if ThirdPartyList is Nothing.
+            Return ThirdPartyList?.GroupBy(Function(x) Tuple.Create(Of String, String)(x.SerialNumber, x.DealershipName), Function(x) x)
         End Get
     End Property
 End Class

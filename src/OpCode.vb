@@ -4,11 +4,11 @@ Public Class OpCode
             ' A non-empty OpCodeId takes priority; otherwise the key falls back to the code,
             ' e.g. serial "AB12" and code " Oil Change " give "ab12/oil_change".
             If OpCodeId <> Guid.Empty Then
-                Return String.Format("{0}/{1}", SerialNumber.ToLower, OpCodeId.ToString.ToLower)
+                Return String.Format("{0}/{1}", SerialNumber?.ToLower, OpCodeId.ToString.ToLower)
             Else
                 ' Codes that differ only in case, or in spaces versus underscores, share one
-                ' key. A null Code throws here.
-                Return String.Format("{0}/{1}", SerialNumber.ToLower, Code.Trim.Replace(" ", "_").ToLower)
+                ' key. A null Code leaves the part after "/" empty.
+                Return String.Format("{0}/{1}", SerialNumber?.ToLower, Code?.Trim.Replace(" ", "_").ToLower)
             End If
         End Get
     End Property

@@ -4,7 +4,7 @@ Public Class OrderNotes
         Get
             ' VIN is not lowercased, so the same VIN in different letter case gives two
             ' different keys.
-            Return SerialNumber.ToLower & "/" & VIN
+            Return SerialNumber?.ToLower & "/" & VIN
         End Get
     End Property
 

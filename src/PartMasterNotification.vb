@@ -3,7 +3,7 @@ Public Class PartMasterNotification
         Get
             ' A null DateUpdated leaves the key ending in "/". The date text follows the
             ' current culture's format.
-            Return SerialNumber.ToLower & "/" & MasterRef.ToString.ToLower & "/" & DateUpdated
+            Return SerialNumber?.ToLower & "/" & MasterRef.ToString.ToLower & "/" & DateUpdated
         End Get
     End Property
 

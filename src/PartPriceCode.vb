@@ -3,12 +3,12 @@ Imports System
 Public Class PartPriceCode
 
     ''' <summary>
-    ''' Reading Id needs SerialNumber to be set, since ToLower on Nothing throws. Both parts are
+    ''' Id starts with "/" until SerialNumber is set. Both parts are
     ''' lowercased, so serial "ABC" gives "abc/" followed by the Guid in lowercase.
     ''' </summary>
     Public ReadOnly Property Id() As String
         Get
-            Return SerialNumber.ToLower & "/" & PartPriceCodeId.ToString.ToLower
+            Return SerialNumber?.ToLower & "/" & PartPriceCodeId.ToString.ToLower
         End Get
     End Property
 

@@ -2,8 +2,8 @@ Public Class PartsAdjustment
     Public ReadOnly Property Id As String
         Get
             ' Keys stay distinct only if AdjustmentID is unique within a serial number, e.g.
-            ' "ab12/42". A null SerialNumber throws.
-            Return SerialNumber.ToLower() & "/" & AdjustmentID
+            ' "ab12/42". A null SerialNumber leaves "/" first.
+            Return SerialNumber?.ToLower() & "/" & AdjustmentID
         End Get
     End Property
     Public Property SerialNumber As String

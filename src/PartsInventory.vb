@@ -4,9 +4,9 @@ Public Class PartsInventory
 	Public ReadOnly Property Id As String
 		Get
 			' Derived on every read, so it follows SerialNumber and PartId. SerialNumber has
-			' no default and must be set first, or ToLower throws. Serial "AB12" gives "ab12/"
+			' no default and must be set first, or Id starts with "/". Serial "AB12" gives "ab12/"
 			' then the lowercase GUID.
-			Return SerialNumber.ToLower & "/" & PartId.ToString().ToLower()
+			Return SerialNumber?.ToLower & "/" & PartId.ToString().ToLower()
 		End Get
 	End Property
 

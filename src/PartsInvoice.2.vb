@@ -17,12 +17,12 @@ Public Class PartsInvoice
 
     ''' <summary>
     ''' The key uses InvoiceId, not InvoiceNumber. For example, serial "SN01" gives "sn01/"
-    ''' followed by the lower-case GUID. SerialNumber is not set here, so reading Id before it
-    ''' is assigned throws.
+    ''' followed by the lower-case GUID. SerialNumber is not set here, so Id starts with "/" until it
+    ''' is assigned.
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return SerialNumber.ToLower() + "/" + InvoiceId.ToString().ToLower()
+            Return SerialNumber?.ToLower() + "/" + InvoiceId.ToString().ToLower()
         End Get
     End Property
 

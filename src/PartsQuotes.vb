@@ -3,11 +3,11 @@ Public Class PartsQuote
 
     ''' <summary>
     ''' Same key form as PartPriceCode.Id: lowercased SerialNumber, "/", then lowercased
-    ''' QuoteID. This throws if SerialNumber is Nothing.
+    ''' QuoteID. It starts with "/" if SerialNumber is Nothing.
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return SerialNumber.ToLower & "/" & QuoteID.ToString.ToLower
+            Return SerialNumber?.ToLower & "/" & QuoteID.ToString.ToLower
         End Get
     End Property
 

@@ -5,9 +5,9 @@ Public Class Prospect
     'Primary Keys
     Public ReadOnly Property Id As String
         Get
-            ' Unlike the parts models, SerialNumber has no default, so reading Id before it is
-            ' set throws NullReferenceException.
-            Return $"{SerialNumber.ToLower()}/{ProspectId.ToString().ToLower()}"
+            ' Unlike the parts models, SerialNumber has no default, so Id starts with "/" until it is
+            ' set.
+            Return $"{SerialNumber?.ToLower()}/{ProspectId.ToString().ToLower()}"
         End Get
     End Property
 

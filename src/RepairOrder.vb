@@ -24,13 +24,13 @@ Public Class RepairOrder
     End Sub
 
     ''' <summary>
-    ''' Reading Id before SerialNumber is set throws, because the constructor leaves SerialNumber as
+    ''' Id starts with "/" until SerialNumber is set, because the constructor leaves SerialNumber as
     ''' Nothing. Serial "AB12" with a given RepairOrderId yields "ab12/" followed by the lowercase
     ''' GUID.
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return Me.SerialNumber.ToLower + "/" + Me.RepairOrderId.ToString.ToLower
+            Return Me.SerialNumber?.ToLower + "/" + Me.RepairOrderId.ToString.ToLower
         End Get
     End Property
 

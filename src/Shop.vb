@@ -1,12 +1,12 @@
 Public Class Shop
     ''' <summary>
     ''' Key is the lowercased SerialNumber, "/", then ShopId. For example, serial "AB12" gives
-    ''' "ab12/" followed by the hyphenated GUID. SerialNumber has no default, so reading Id
-    ''' while it is Nothing throws NullReferenceException.
+    ''' "ab12/" followed by the hyphenated GUID. SerialNumber has no default, so Id starts
+    ''' with "/" while it is Nothing.
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return Me.SerialNumber.ToLower & "/" & Me.ShopId.ToString.ToLower
+            Return Me.SerialNumber?.ToLower & "/" & Me.ShopId.ToString.ToLower
         End Get
     End Property
 

@@ -1,11 +1,11 @@
 Public Class Skill
     ''' <summary>
     ''' Same "serial/guid" key shape as Shop.Id. Lowercasing makes the key the same whatever
-    ''' case SerialNumber arrives in. A Nothing SerialNumber throws here.
+    ''' case SerialNumber arrives in. A Nothing SerialNumber leaves "/" first.
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return Me.SerialNumber.ToLower & "/" & Me.SkillId.ToString.ToLower
+            Return Me.SerialNumber?.ToLower & "/" & Me.SkillId.ToString.ToLower
         End Get
     End Property
     Public Property SkillId As Guid

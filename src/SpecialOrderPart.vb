@@ -5,7 +5,7 @@ Public Class SpecialOrderPart
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return Me.SerialNumber.ToLower & "/" & Me.ReferenceId.ToString.ToLower
+            Return Me.SerialNumber?.ToLower & "/" & Me.ReferenceId.ToString.ToLower
         End Get
     End Property
 

@@ -8,9 +8,9 @@ Public Class TimeClockActivity
 
     Public ReadOnly Property Id As String
         Get
-            ' Throws if SerialNumber is Nothing, since the constructor leaves it unset. Example:
+            ' Starts with "/" if SerialNumber is Nothing, as the constructor leaves it. Example:
             ' "AB12" and 42 give "ab12/42".
-            Return SerialNumber.ToLower() & "/" & TimeClockId
+            Return SerialNumber?.ToLower() & "/" & TimeClockId
         End Get
     End Property
     Public Property TimeClockId As Integer

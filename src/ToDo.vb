@@ -1,9 +1,9 @@
 Public Class ToDo
     Public ReadOnly Property Id As String
         Get
-            ' There is no constructor, so this throws until SerialNumber is set. Guid.ToString
+            ' There is no constructor, so this starts with "/" until SerialNumber is set. Guid.ToString
             ' already yields lower-case hex.
-            Return Me.SerialNumber.ToLower & "/" & Me.ToDoId.ToString
+            Return Me.SerialNumber?.ToLower & "/" & Me.ToDoId.ToString
         End Get
     End Property
 

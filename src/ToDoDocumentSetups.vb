@@ -11,8 +11,8 @@ Public Class ToDoDocumentSetups
     Public ReadOnly Property Id As String
         Get
             ' The Id is the lower-cased serial alone, so one setup list exists per serial. It
-            ' throws if SerialNumber is Nothing.
-            Return Me.SerialNumber.ToLower
+            ' is Nothing if SerialNumber is Nothing.
+            Return Me.SerialNumber?.ToLower
         End Get
     End Property
 

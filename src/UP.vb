@@ -2,11 +2,11 @@ Public Class UP
 
        ''' <summary>
        ''' Read-only key built as lowercased SerialNumber, "/", then lowercased UPId, e.g. serial
-       ''' "AB12" gives "ab12/" followed by the Guid text. Throws if SerialNumber is Nothing.
+       ''' "AB12" gives "ab12/" followed by the Guid text. Starts with "/" if SerialNumber is Nothing.
        ''' </summary>
        Public ReadOnly Property Id() As String
            Get
-               Return [SerialNumber].ToLower() & "/" & UPId.ToString.ToLower
+               Return [SerialNumber]?.ToLower() & "/" & UPId.ToString.ToLower
            End Get
        End Property
 

@@ -6,7 +6,7 @@ Public Class VehicleColorMaintenance
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return SerialNumber.ToLower & "/" & ColorId.ToString.ToLower
+            Return SerialNumber?.ToLower & "/" & ColorId.ToString.ToLower
         End Get
     End Property
     Public Property Code As String

@@ -5,11 +5,11 @@ Public Class VehicleLotValidation
 
     ''' <summary>
     ''' Built as lowercase serial, "/", lowercase ValidationId. SerialNumber must be set first,
-    ''' or reading Id throws.
+    ''' or Id starts with "/".
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            Return SerialNumber.ToLower & "/" & ValidationId.ToString.ToLower
+            Return SerialNumber?.ToLower & "/" & ValidationId.ToString.ToLower
         End Get
     End Property
 

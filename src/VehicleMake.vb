@@ -2,8 +2,8 @@ Public Class VehicleMake
     Public ReadOnly Property Id As String
         Get
             ' Lowercasing gives serials that differ only by case the same key. A Nothing
-            ' SerialNumber throws here.
-            Return String.Format("{0}/{1}", SerialNumber.ToLower(), MakeId)
+            ' SerialNumber leaves "/" first.
+            Return String.Format("{0}/{1}", SerialNumber?.ToLower(), MakeId)
         End Get
     End Property
     Public Property SerialNumber As String

@@ -5,10 +5,10 @@ Public Class WarrantyPayment
     ' Composite key: SerialNumber/PaymentNumber (lowercase)
     Public ReadOnly Property Id As String
         Get
-            ' Both SerialNumber and PaymentNumber must be set before Id is read, or ToLower
-            ' throws. Casing is folded, so "ABC" and "P1" give "abc/p1", the same key as
+            ' Both SerialNumber and PaymentNumber must be set before Id is read, or its part
+            ' is empty. Casing is folded, so "ABC" and "P1" give "abc/p1", the same key as
             ' "abc"/"p1".
-            Return SerialNumber.ToLower() & "/" & PaymentNumber.ToLower()
+            Return SerialNumber?.ToLower() & "/" & PaymentNumber?.ToLower()
         End Get
     End Property
 

@@ -10,10 +10,10 @@ Public Class WorkplanAppointment
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException when SerialNumber is Nothing, and the
+            ' Starts with "/" when SerialNumber is Nothing, and the
             ' culture-sensitive ToLower merges serials that differ only by case. Example:
             ' "XY9" gives "xy9/" plus the lowercase, hyphenated 36-character Guid.
-            Return SerialNumber.ToLower & "/" & AppointmentId.ToString
+            Return SerialNumber?.ToLower & "/" & AppointmentId.ToString
         End Get
     End Property
 

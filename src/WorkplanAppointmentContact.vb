@@ -11,11 +11,11 @@ Public Class WorkplanAppointmentContact
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException when SerialNumber is Nothing. ToLower uses the
+            ' Starts with "/" when SerialNumber is Nothing. ToLower uses the
             ' current culture, and serials that differ only by case map to one key. Example:
             ' "AB12" with an AppointmentId gives "ab12/" followed by the 36-character
             ' lowercase, hyphenated Guid.
-            Return SerialNumber.ToLower & "/" & AppointmentId.ToString
+            Return SerialNumber?.ToLower & "/" & AppointmentId.ToString
         End Get
     End Property
 

@@ -11,9 +11,9 @@ Public Class WorkplanDocumentSetups
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException when SerialNumber is Nothing. The
+            ' Nothing when SerialNumber is Nothing. The
             ' culture-sensitive ToLower makes "AB12" and "ab12" the same key, "ab12".
-            Return SerialNumber.ToLower
+            Return SerialNumber?.ToLower
         End Get
     End Property
 

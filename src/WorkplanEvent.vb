@@ -71,9 +71,9 @@ Public Class WorkplanEvent
     ''' </summary>
     Public ReadOnly Property Id As String
         Get
-            ' Throws NullReferenceException when SerialNumber is Nothing. Example: "AB12"
+            ' Starts with "/" when SerialNumber is Nothing. Example: "AB12"
             ' gives "ab12/" followed by the lowercase, hyphenated EventId.
-            Return SerialNumber.ToLower & "/" & EventId.ToString
+            Return SerialNumber?.ToLower & "/" & EventId.ToString
         End Get
     End Property
 

@@ -14,10 +14,12 @@ Public Class ContactsTests
     End Sub
 
     <Fact>
-    Public Sub ReadingAnIdWithoutSerialNumberThrows()
-        Dim contact = JsonSerializer.DeserializeFromString(Of Contact)("{}")
+    Public Sub ARequestBuiltInCodeSerializesBeforeItsSerialNumbersAreSet()
+        Dim request = New CreditProcess()
 
-        Assert.Throws(Of NullReferenceException)(Function() contact.Id)
+        Assert.Contains("""Buyer"":{", JsonSerializer.SerializeToString(request))
+        Assert.Null(request.DealerInfo.Id)
+        Assert.Equal("/" & Guid.Empty.ToString(), request.Buyer.Id)
     End Sub
 
 End Class

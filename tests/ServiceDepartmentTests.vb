@@ -14,6 +14,7 @@ Public Class ServiceDepartmentTests
         Dim request = JsonSerializer.DeserializeFromString(Of OpCodeSave)("{""OpCodeInfo"":{""SerialNumber"":""AB12"",""Code"":"" Oil Change ""}}")
 
         Assert.Equal("ab12/oil_change", request.OpCodeInfo.Id)
+        Assert.Equal("/", New OpCodeSave().OpCodeInfo.Id)
     End Sub
 
     <Fact>

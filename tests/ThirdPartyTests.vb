@@ -19,6 +19,7 @@ Public Class ThirdPartyTests
         Assert.Equal(2, groups.Count)
         Assert.Equal(Tuple.Create("AB12", "North"), groups(0).Key)
         Assert.Equal(2, groups(0).Count())
+        Assert.Equal("{}", JsonSerializer.SerializeToString(New ThirdPartyGetResponse()))
     End Sub
 
     <Fact>

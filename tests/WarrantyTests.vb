@@ -5,6 +5,7 @@ Public Class WarrantyTests
         Dim request = JsonSerializer.DeserializeFromString(Of WarrantyPaymentSave)("{""WarrantyPaymentInfo"":{""SerialNumber"":""AB12"",""PaymentNumber"":""PAY-9X""}}")
 
         Assert.Equal("ab12/pay-9x", request.WarrantyPaymentInfo.Id)
+        Assert.Equal("ab12/", New WarrantyPayment With {.SerialNumber = "AB12"}.Id)
     End Sub
 
     <Fact>
