@@ -1,30 +1,26 @@
-Option Strict On
-Option Explicit On
-
-Imports ServiceStack.ServiceHost
+Imports System
 
 ''' <summary>
-''' Upload payment and validate contract
+''' Both lists start empty rather than Nothing.
 ''' </summary>
-<Restrict(VisibilityTo:=EndpointAttributes.None)>
-Public Class ContractValidationChange
-    Implements IReturn(Of Confirmation)
-    Public Property ContractValidationInfo As New ContractValidation
-    ''' <summary>
-    ''' Defaults to True, so a synchronous run needs False set explicitly.
-    ''' </summary>
-    Public Property IsAsynchronous As Boolean = True
-    Public Property UserRequest As String
-End Class
-''' <summary>
-''' Save contract information
-''' </summary>
-<Restrict(VisibilityTo:=EndpointAttributes.None)>
-Public Class ContractValidationProcess
-    Implements IReturn(Of Confirmation)
-    Public Property ContractInfo As New ContractValidation
-    ''' <summary>
-    ''' Has no initializer, so it stays Nothing unless the caller supplies bytes.
-    ''' </summary>
-    Public Property XML As Byte()
+Public Class ContractValidation
+    Public ReadOnly Property Id As String
+        Get
+            ' Keyed by DealId, not BodId, so there is one record per deal and dealer. It starts
+            ' with "/" if SerialNumber is Nothing.
+            Return SerialNumber?.ToLower() + "/" + DealId.ToString.ToLower()
+        End Get
+    End Property
+
+    Public Property BodId As Guid
+    Public Property DealId As Guid
+    Public Property SerialNumber As String
+    Public Property Manufacturer As String
+    Public Property Validated As Boolean
+    Public Property Response As String
+    Public Property LastUpdate As DateTime
+    Public Property ValidationNumber As String
+    Public Property Status As String
+    Public Property Files As List(Of ContractValidationFile) = New List(Of ContractValidationFile)()
+    Public Property ContractValidationFields As List(Of ContractValidationField) = New List(Of ContractValidationField)()
 End Class

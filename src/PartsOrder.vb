@@ -1,40 +1,41 @@
-Imports ServiceStack.ServiceHost
+Imports ServiceStack.DataAnnotations
 
-Public Class PartsOrderGetResponse
-    Public Property PartsOrders As List(Of PartsOrder)
-End Class
+Public Class PartsOrder
 
-''' <summary>
-''' Restrict with None hides this request from all endpoint metadata.
-''' </summary>
-<Restrict(VisibilityTo:=EndpointAttributes.None)>
-Public Class PartsOrderSave
-    Implements IReturn(Of Confirmation)
     ''' <summary>
-    ''' This starts as a new PartsOrder, so a request built in code already carries an instance.
+    ''' Strings start empty so that Id works on a new instance. Assigning Nothing to
+    ''' SerialNumber or OrderNumber later makes Id throw.
     ''' </summary>
-    Public Property PartsOrderInfo As New PartsOrder
-End Class
+    Public Sub New()
+        OrderNumber = ""
+        OrderType = ""
+        OrderLines = New List(Of PartsOrderLine)()
+        SerialNumber = ""
+        Status = ""
+        ManufacturerInfo = New List(Of PartsOrderManufacturerInfo)()
+    End Sub
 
-<Restrict(VisibilityTo:=EndpointAttributes.None)>
-Public Class PartsOrderUpload
-    Implements IReturn(Of Confirmation)
     ''' <summary>
-    ''' An omitted MessageId is -1 and an omitted IsAsynchronous is True.
+    ''' Only spaces become underscores. Serial "SN01" and order " po 12 " give "sn01/po_12".
     ''' </summary>
-    Public Property MessageId As Integer = -1
-    Public Property IsAsynchronous As Boolean = True
-    Public Property SerialNumber As String = ""
-    ''' <summary>
-    ''' This is Nothing when omitted, whereas both lists below start empty.
-    ''' </summary>
-    Public Property PartsOrders As Byte()
-    Public Property PartsOrderSaves As New List(Of PartsOrder)
-    Public Property PartsOrderDeletes As New List(Of PartsOrder)
-End Class
+    Public ReadOnly Property Id As String
+        Get
+            Return SerialNumber.ToLower() + "/" + OrderNumber.Trim().Replace(" ", "_").ToLower()
+        End Get
+    End Property
 
-<Restrict(VisibilityTo:=EndpointAttributes.None)>
-Public Class PartsOrderProcess
-    Implements IReturn(Of Confirmation)
-    Public Property PartsOrderInfo As New PartsOrder
+    Public Property OrderNumber As String
+    Public Property ReferenceNumber As String
+    Public Property OrderType As String
+    Public Property Supplier As String
+    Public Property OrderDate As Date
+    Public Property SubmissionDate As Date?
+    Public Property OrderLines As List(Of PartsOrderLine)
+    Public Property SerialNumber As String
+    Public Property Status As String
+    Public Property LastUpdate As Date
+    Public Property Comments As String
+    Public Property EmployeeRef As Guid
+    Public Property ManufacturerInfo As List(Of PartsOrderManufacturerInfo)
+
 End Class

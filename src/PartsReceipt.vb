@@ -1,25 +1,48 @@
-Imports ServiceStack.ServiceHost
+Imports ServiceStack
+Imports ServiceStack.DataAnnotations
 
-Public Class PartsReceiptGetResponse
-    Public Property PartsReceipts As List(Of PartsReceipt)
-End Class
+Public Class PartsReceipt
+    'Primary Keys
+    Public ReadOnly Property Id As String
+        Get
+            ' Key is "serial/guid" in lowercase, e.g. serial "AB12" gives "ab12/" followed by
+            ' the GUID. A Nothing SerialNumber throws here.
+            Return $"{SerialNumber.ToLower()}/{ReceiptID.ToString().ToLower()}"
+        End Get
+    End Property
 
-''' <summary>
-''' This is hidden from all endpoint metadata. Receipts have only save and transfer requests,
-''' with no upload.
-''' </summary>
-<Restrict(VisibilityTo:=EndpointAttributes.None)>
-Public Class PartsReceiptSave
-    Implements IReturn(Of Confirmation)
-    Public Property PartsReceiptInfo As New PartsReceipt
-End Class
+    Public Property SerialNumber As String = ""
+    Public Property ReceiptID As Guid
 
-<Restrict(VisibilityTo:=EndpointAttributes.None)>
-Public Class PartsReceiptTransfer
-    Implements IReturn(Of Confirmation)
+    Public Property ReceiptDate As DateTime
+
+    Public Property ReceiptNumber As String = ""
+
     ''' <summary>
-    ''' These are nullable, so a bound that is not sent stays Nothing.
+    ''' Starts as an empty list, so lines can be added without a null check.
     ''' </summary>
-    Public Property StartDate As Date?
-    Public Property EndDate As Date?
+    Public Property ReceiptLines As New List(Of PartsReceiptLine)
+
+    Public Property LastUpdate As DateTime
+End Class
+
+Public Class PartsReceiptLine
+
+    Public Property LineId As String
+
+    Public Property PartNumber As String
+
+    Public Property PartRef As Guid
+
+    Public Property OrderNumber As String = ""
+
+    Public Property OrderRef As String = ""
+
+    Public Property Quantity As Decimal
+
+    Public Property CancelledQuantity As Decimal
+
+    Public Property Cost As Decimal
+
+    Public Property CSR As String
 End Class
