@@ -13,7 +13,7 @@ Public Class Deployment
             ' The key is the lowercase primary serial, a slash, then the lowercase Guid text.
             ' For example, "AB12" gives "ab12/" followed by the 36-character Guid. It starts
             ' with "/" when PrimarySerialNumber is Nothing.
-            Return (Me.PrimarySerialNumber?.ToLower + "/" + CStr(Me.DeploymentId.ToString().ToLower))
+            Return Me.PrimarySerialNumber?.ToLower + "/" + Me.DeploymentId.ToString().ToLower
         End Get
     End Property
     Public Property DeploymentId As Guid

@@ -223,12 +223,12 @@ Public Class ThirdPartyGetResponse
     ''' Read-only and computed from ThirdPartyList, so it has no setter for a deserializer to
     ''' fill.
     ''' </summary>
-    Public ReadOnly Property [GroupBySerialNumber]() As IEnumerable(Of IGrouping(Of Tuple(Of String, String), ThirdParty))
+    Public ReadOnly Property GroupBySerialNumber() As IEnumerable(Of IGrouping(Of Tuple(Of String, String), ThirdParty))
         Get
             ' Tuple equality compares both items by value, so subscribers sharing the same
             ' SerialNumber and DealershipName pair land in one group. The grouping is rebuilt
             ' on each read. It is Nothing if ThirdPartyList is Nothing.
-            Return ThirdPartyList?.GroupBy(Function(x) Tuple.Create(Of String, String)(x.SerialNumber, x.DealershipName), Function(x) x)
+            Return ThirdPartyList?.GroupBy(Function(x) Tuple.Create(x.SerialNumber, x.DealershipName))
         End Get
     End Property
 End Class

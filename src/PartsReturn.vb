@@ -6,7 +6,7 @@ Public Class PartsReturn
         Get
             ' Key is "serial/number", e.g. serial "AB12" with ReturnNumber 42 gives "ab12/42".
             ' Lowercasing only changes the serial, and a Nothing SerialNumber throws.
-            Return $"{SerialNumber.ToLower()}/{ReturnNumber.ToString().ToLower()}"
+            Return $"{SerialNumber.ToLower()}/{ReturnNumber}"
         End Get
     End Property
 

@@ -4,9 +4,9 @@ Public Class PartsShipment
     'Primary Keys
     Public ReadOnly Property Id As String
         Get
-            ' ShipmentNumber is already a string, so only ToLower matters: "AB12" and "SH-9A"
-            ' give "ab12/sh-9a". A Nothing in either part throws.
-            Return $"{SerialNumber.ToLower()}/{ShipmentNumber.ToString().ToLower()}"
+            ' Both parts are lowercased: "AB12" and "SH-9A" give "ab12/sh-9a". A Nothing in
+            ' either part throws.
+            Return $"{SerialNumber.ToLower()}/{ShipmentNumber.ToLower()}"
         End Get
     End Property
 

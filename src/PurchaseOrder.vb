@@ -6,7 +6,7 @@ Public Class PurchaseOrder
             ' Key is lowercased "serial/number". PONumber wins unless it is empty and
             ' PurchaseOrderNumber is above zero, e.g. "AB12", "", 42 gives "ab12/42".
             ' SerialNumber has no default, so it must be set before reading Id.
-            Return SerialNumber?.ToLower + "/" + If(String.IsNullOrEmpty(PONumber) AndAlso PurchaseOrderNumber > 0, PurchaseOrderNumber.ToString.ToLower, PONumber.ToString.ToLower)
+            Return SerialNumber?.ToLower + "/" + If(String.IsNullOrEmpty(PONumber) AndAlso PurchaseOrderNumber > 0, PurchaseOrderNumber.ToString, PONumber.ToLower)
         End Get
     End Property
     Public Property SerialNumber As String

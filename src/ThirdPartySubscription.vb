@@ -29,11 +29,11 @@ Public Class ThirdPartySubscription
         End Get
     End Property
 
-    Public Function GetCSVString(ByVal l As IEnumerable(Of String)) As String
+    Public Function GetCSVString(ByVal values As IEnumerable(Of String)) As String
         ' Joins with bare commas and no quoting. For example, {"read","write"} gives "read,write",
         ' and an empty list gives "". A value that contains a comma cannot be told apart
         ' afterwards.
-        Return String.Empty & (String.Join(",", l.ToArray()))
+        Return String.Join(",", values)
     End Function
     Public Property RequestType As String
     Public Property LastDateAccessed As Date
