@@ -3,7 +3,7 @@ Imports ServiceStack.ServiceHost
 ''' <summary>
 ''' A Service Specific to HLESubmit functions for creditProcess
 ''' </summary>
-<[Restrict](VisibilityTo:=EndpointAttributes.None)>
+<Restrict(VisibilityTo:=EndpointAttributes.None)>
 Public Class CreditProcess
     Implements IReturn(Of Confirmation)
 
@@ -97,7 +97,7 @@ End Class
 ''' VisibilityTo None hides this request from ServiceStack's metadata pages. It does not stop
 ''' the service from being called.
 ''' </summary>
-<[Restrict](VisibilityTo:=EndpointAttributes.None)>
+<Restrict(VisibilityTo:=EndpointAttributes.None)>
 Public Class DealerSave
     Implements IReturn(Of Confirmation)
 
@@ -109,7 +109,7 @@ Public Class DealerSave
 End Class
 
 
-<[Restrict](VisibilityTo:=EndpointAttributes.None)>
+<Restrict(VisibilityTo:=EndpointAttributes.None)>
 Public Class DealerUpload
     Implements IReturn(Of Confirmation)
 

@@ -22,10 +22,7 @@ Public Class DealSaleTypesSetupsGet
   Implements IReturn(Of DealSaleTypesSetupsGetResponse)
 
   Public Property SerialNumber As String
-  ''' <summary>
-  ''' The brackets only escape the name; it still serializes as ModifiedSince.
-  ''' </summary>
-  Public Property [ModifiedSince] As DateTime?
+  Public Property ModifiedSince As DateTime?
 
 End Class
 

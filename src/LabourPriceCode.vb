@@ -27,11 +27,8 @@ Public Class LabourPriceCode
   Public Property GSTAccount As String
   Public Property PSTAccount As String
   Public Property Prompt As Boolean
-  ''' <summary>
-  ''' The brackets only escape the name; the property is still called GST.
-  ''' </summary>
-  Public Property [GST] As Boolean
-  Public Property [PST] As Boolean
+  Public Property GST As Boolean
+  Public Property PST As Boolean
   Public Property WarrantyReceivableAccount As String
   Public Property WarrantyDeductibleAccount As String
   Public Property WarrantyDeductibleGST As Boolean

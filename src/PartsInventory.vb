@@ -24,7 +24,7 @@ Public Class PartsInventory
 	Property Comments As String = ""
 	Property Bin1 As String = ""
 	Property Bin2 As String = ""
-	Property [Group] As String = ""
+	Property Group As String = ""
 	Property [Class] As String = ""
 	Property Source As String = ""
 	Property Manufacturer As String = ""

@@ -23,7 +23,7 @@ Public Class RepairOrderPartsLine
     Public Property Cost As Decimal
     Public Property UnitPrice As Decimal
     Public Property ExtendedPrice As Decimal
-    Public Property [NoHistory] As Boolean
+    Public Property NoHistory As Boolean
     Public Property Tax1 As Decimal
     Public Property Tax2 As Decimal
     Public Property Discount As Decimal

@@ -6,7 +6,7 @@ Public Class UP
        ''' </summary>
        Public ReadOnly Property Id() As String
            Get
-               Return [SerialNumber]?.ToLower() & "/" & UPId.ToString.ToLower
+               Return SerialNumber?.ToLower() & "/" & UPId.ToString.ToLower
            End Get
        End Property
 
