@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class DealProtectionSetups
     Public Sub New()
-        _Setup = New List(Of DealProtectionSetups.ProtectionSetup)()
+        Setup = New List(Of DealProtectionSetups.ProtectionSetup)()
     End Sub
     Public ReadOnly Property Id As String
         Get
@@ -19,7 +19,7 @@ Public Class DealProtectionSetups
     Public Class ProtectionSetup
         Public Sub New()
             ' New entries start active. Inactive flags an entry while it stays in the list.
-            _Inactive = False
+            Inactive = False
         End Sub
         Public Property Name As String
         Public Property Provider As String
@@ -33,7 +33,7 @@ End Class
 
 Public Class DealSaleTypesSetups
     Public Sub New()
-        _SaleTypesList = New List(Of DealSaleTypesSetups.SaleType)()
+        SaleTypesList = New List(Of DealSaleTypesSetups.SaleType)()
     End Sub
     Public ReadOnly Property Id As String
         Get
@@ -46,7 +46,7 @@ Public Class DealSaleTypesSetups
     Public Property LastUpdate As Date
     Public Class SaleType
         Public Sub New()
-            _Inactive = False
+            Inactive = False
         End Sub
         Public Property Name As String
         Public Property BaseType As String
@@ -56,7 +56,7 @@ End Class
 
 Public Class DealSourceSetups
     Public Sub New()
-        _SetupList = New List(Of DealSourceSetups.SourceSetup)()
+        SetupList = New List(Of DealSourceSetups.SourceSetup)()
     End Sub
     Public ReadOnly Property Id As String
         Get
@@ -69,7 +69,7 @@ Public Class DealSourceSetups
     Public Property LastUpdate As Date
     Public Class SourceSetup
         Public Sub New()
-            _Inactive = False
+            Inactive = False
         End Sub
         Public Property Name As String
         Public Property Source As String
@@ -81,7 +81,7 @@ End Class
 
 Public Class DealStatusSetups
     Public Sub New()
-        _SetupList = New List(Of DealStatusSetups.StatusSetup)()
+        SetupList = New List(Of DealStatusSetups.StatusSetup)()
     End Sub
     Public ReadOnly Property Id As String
         Get
@@ -94,7 +94,7 @@ Public Class DealStatusSetups
     Public Property LastUpdate As Date
     Public Class StatusSetup
         Public Sub New()
-            _Inactive = False
+            Inactive = False
         End Sub
         Public Property Name As String
         Public Property SystemStatus As String
@@ -108,7 +108,7 @@ End Class
 
 Public Class DealTaxStructureSetups
     Public Sub New()
-        _SetupList = New List(Of DealTaxStructureSetups.TaxSetup)()
+        SetupList = New List(Of DealTaxStructureSetups.TaxSetup)()
     End Sub
     Public ReadOnly Property Id As String
         Get
@@ -121,7 +121,7 @@ Public Class DealTaxStructureSetups
     Public Property LastUpdate As Date
     Public Class TaxSetup
         Public Sub New()
-            _Inactive = False
+            Inactive = False
         End Sub
         Public Property Name As String
         Public Property Inactive As Boolean
@@ -130,7 +130,7 @@ End Class
 
 Public Class DealWarrantySetups
     Public Sub New()
-        _SetupList = New List(Of DealWarrantySetups.WarrantySetup)()
+        SetupList = New List(Of DealWarrantySetups.WarrantySetup)()
     End Sub
     Public ReadOnly Property Id As String
         Get
@@ -143,7 +143,7 @@ Public Class DealWarrantySetups
     Public Property LastUpdate As Date
     Public Class WarrantySetup
         Public Sub New()
-            _Inactive = False
+            Inactive = False
         End Sub
         Public Property Type As String
         Public Property CompanyName As String

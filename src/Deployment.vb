@@ -6,7 +6,7 @@ Public Class Deployment
     Public Sub New()
         ' The list starts empty rather than Nothing, but the public setter can still replace
         ' it with Nothing.
-        _SerialNumbers = New List(Of String)()
+        SerialNumbers = New List(Of String)()
     End Sub
     Public ReadOnly Property Id As String
         Get

@@ -6,13 +6,13 @@ Public Class ThirdPartySalesProduct
     Public Sub New()
         ' Every string starts empty, so an instance with no matching data still returns "" rather
         ' than Nothing.
-        _thirdPartySource = String.Empty
-        _thirdPartyID = String.Empty
-        _provider = String.Empty
-        _thirdPartyCode = String.Empty
-        _title = String.Empty
-        _description = String.Empty
-        _Content = String.Empty
+        ThirdPartySource = String.Empty
+        ThirdPartyID = String.Empty
+        Provider = String.Empty
+        ThirdPartyCode = String.Empty
+        Title = String.Empty
+        Description = String.Empty
+        content = String.Empty
     End Sub
 
 
@@ -22,9 +22,5 @@ Public Class ThirdPartySalesProduct
     Public Property ThirdPartyCode As String
     Public Property Title As String
     Public Property Description As String
-    ''' <summary>
-    ''' VB names are case-insensitive, so the _Content assigned in the constructor is this
-    ''' property's backing field.
-    ''' </summary>
     Public Property content As String
 End Class

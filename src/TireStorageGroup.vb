@@ -1,7 +1,7 @@
 Public Class TireStorageGroup
     Public Sub New()
         ' Never Nothing on a new group, so items can be added without a null check.
-        _TireStorages = New List(Of TireStorageItem)
+        TireStorages = New List(Of TireStorageItem)
     End Sub
 
     Public Property GroupId As Guid

@@ -46,11 +46,11 @@ End Class
 ''' </summary>
 Public Class TireStorageLabourLine
     Public Sub New()
-        _id = Guid.Empty
-        _opCode = String.Empty
-        _opDescription = String.Empty
-        _soldHours = 0
-        _price = 0
+        Id = Guid.Empty
+        OpCode = String.Empty
+        OpDescription = String.Empty
+        SoldHours = 0
+        Price = 0
     End Sub
 
     Public Property Id As Guid
@@ -65,11 +65,11 @@ End Class
 ''' </summary>
 Public Class TireStoragePartLine
     Public Sub New()
-        _id = Guid.Empty
-        _partNumber = String.Empty
-        _partDescription = String.Empty
-        _requested = 0
-        _price = 0
+        Id = Guid.Empty
+        PartNumber = String.Empty
+        PartDescription = String.Empty
+        Requested = 0
+        Price = 0
     End Sub
 
     Public Property Id As Guid

@@ -19,7 +19,7 @@ Public Class TireStoragePackage
         Get
             ' Both parts are lower-cased, so "AB12" and a Guid give "ab12/" plus the lower-case
             ' Guid. Setting SerialNumber to Nothing makes this throw.
-            Return _SerialNumber.ToLower & "/" & _TireStorageId.ToString.ToLower
+            Return SerialNumber.ToLower & "/" & TireStorageId.ToString.ToLower
         End Get
     End Property
     Public Property TireStorageId As Guid

@@ -1,16 +1,15 @@
 Public Class Transportation
     Public Sub New()
         ' Code and Description are not initialised and stay Nothing until set.
-        _serialNumber = String.Empty
-        _isInactive = False
-        _isWeb = False
-        _shopRefs = New List(Of Guid)
+        SerialNumber = String.Empty
+        IsInactive = False
+        IsWeb = False
+        ShopRefs = New List(Of Guid)
     End Sub
     Public ReadOnly Property Id As String
         Get
-            ' _SerialNumber and _serialNumber are the same field. Id throws if SerialNumber is
-            ' set to Nothing.
-            Return Me._SerialNumber.ToLower & "/" & Me._TransportationId.ToString.ToLower()
+            ' Id throws if SerialNumber is set to Nothing.
+            Return Me.SerialNumber.ToLower & "/" & Me.TransportationId.ToString.ToLower()
         End Get
     End Property
     Public Property TransportationId As Guid
