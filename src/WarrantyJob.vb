@@ -91,11 +91,8 @@ Public Class WarrantyJob
     Public Property RentalInvoiceNumber As String = ""
     Public Property RentalPrice As Decimal = 0
     Public Property RentalComments As String = ""
-    ''' <summary>
-    ''' The 0 initializer converts to False.
-    ''' </summary>
-    Public Property AddedOperation As Boolean = 0
-    Public Property AfterWarrantyAssistance As Boolean = 0
+    Public Property AddedOperation As Boolean = False
+    Public Property AfterWarrantyAssistance As Boolean = False
 End Class
 
 Public Class WarrantyMaterialLine
