@@ -1,116 +1,130 @@
-Imports ServiceStack.ServiceHost
+Option Explicit On
+Option Strict On
+Imports ServiceStack
 Imports System.Collections.Generic
+Imports ServiceStack.DataAnnotations
 
 ''' <summary>
-''' all the required fields from the Insert of an Appointment.
-''' and from the Insert for either weither a Contact or Vehicle or both
-''' or from the Update of an Appoint without relative to a Contact or Vehicle.
-''' This class is required by the notification process's correlate the relationship aspect
-''' between Appointment and Contacts ans/or Vihicles
-''' It's created in the DTOEvent and used at the Controller
+''' Flat record holding one appointment with its contact and vehicle fields in a single object.
+''' Most strings start as an empty string, but members without an initializer start as Nothing,
+''' so readers must handle both.
 ''' </summary>
-''' <remarks>Date 4/22/2020</remarks>
-Public Class AppointmentContactVehicleInfo
+Public Class AppointmentContactVehicle
 
-    ''' <summary>
-    ''' Only the name and vehicle strings start as empty strings, so those are never Nothing on
-    ''' a new instance; AppointmentStatus is not set here and starts as Nothing.
-    ''' </summary>
-    Public Sub New()
-        ContactLastName = ""
-        ContactFirstName = ""
-        VehicleMake = ""
-        VehicleModel = ""
-        VehicleTrim = ""
-        VehicleYear = ""
-    End Sub
-
-    'Appointment Data
     Public Property AppointmentId As Guid
-    Public Property AppointmentNumber As Integer
-    ''' <summary>
-    ''' Nullable, so Nothing (not known) stays distinct from False.
-    ''' </summary>
-    Public Property AppointmentIsWaiter As Boolean?
-    Public Property AppointmentTime As DateTime
-    Public Property AppointmentPickupTime As DateTime?
-    Public Property AppointmentStatus As String
-    'Contact Data
-    Public Property ContactId As Guid
-    Public Property ContactLastName As String
-    Public Property ContactFirstName As String
-    'Vehicle Data
-    Public Property VehicleId As Guid
-    Public Property VehicleMake As String
-    Public Property VehicleModel As String
-    Public Property VehicleTrim As String
-    ''' <summary>
-    ''' Year is held as a String, matching the other vehicle text fields, not as a number.
-    ''' </summary>
-    Public Property VehicleYear As String
-
-End Class
-
-
-''' <summary>
-''' The instance of data object used to carry the Appoint attributes
-''' that may be converted to attributes of a real Appointment model
-''' inside Partner.
-''' </summary>
-Public Class AppointmentContactVehicleGet
-    Implements IReturn(Of AppointmentContactVehicleGetResponse)
-
-
-    ''' <summary>
-    ''' Ids default to Guid.Empty, numbers to 0 and text to empty; SerialNumber, the date bounds
-    ''' and both lists are not set and start as Nothing.
-    ''' </summary>
-    Public Sub New()
-        AppointmentId = Guid.Empty
-        AppointmentNumber = 0
-        RawAppointmentNumber = String.Empty
-        ContactRef = Guid.Empty
-        VehicleRef = Guid.Empty
-        Status = String.Empty
-        Shop = String.Empty
-        ContactSalesRepRef = Guid.Empty
-        ContactLastName = String.Empty
-        VehicleVIN = String.Empty
-    End Sub
-
     Public Property SerialNumber As String
-    Public Property AppointmentId As Guid
     Public Property AppointmentNumber As Integer
-    Public Property RawAppointmentNumber As String
-    Public Property ContactRef As Guid
-    Public Property VehicleRef As Guid
-    Public Property Status As String
     ''' <summary>
-    ''' Each bound of the ranges below is nullable, so either end can be left unset.
+    ''' Starts empty rather than Nothing, unlike the other appointment strings.
     ''' </summary>
-    Public Property AppointmentSince As DateTime?
-    Public Property AppointmentUntil As DateTime?
-    Public Property ModifiedSince As DateTime?
-    Public Property ModifiedUntil As DateTime?
-    Public Property Shop As String
-    Public Property ContactSalesRepRef As Guid
-    Public Property AppointmentNumberList As List(Of Integer)
-    Public Property RawAppointmentNumberList As List(Of String)
-    Public Property ContactLastName As String
-    Public Property VehicleVIN As String
-
-End Class
-
-''' <summary>
-''' The instance of data object used to carry the collection of AppointmentContactvihicle
-''' representing the general structure of Appointment inside Partner.
-''' </summary>
-Public Class AppointmentContactVehicleGetResponse
-    Public Sub New()
-    End Sub
+    Public Property RawAppointmentNumber As String = String.Empty
+    Public Property AppointmentShop As String
+    Public Property AppointmentAdvisor As String
+    Public Property AppointmentBookingUser As String
+    Public Property AppointmentTransportation As String
+    Public Property AppointmentContactRef As Guid
+    Public Property AppointmentVehicleRef As Guid
+    Public Property AppointmentMileageIn As Integer
+    ''' <summary>
+    ''' Nullable, so Nothing ("not stated") stays distinct from False.
+    ''' </summary>
+    Public Property AppointmentIsComeback As Boolean?
+    Public Property AppointmentIsWaiter As Boolean?
+    ''' <summary>
+    ''' A DateTime value type, so it reads DateTime.MinValue until assigned; the UTC and pickup
+    ''' times are nullable and can be Nothing instead.
+    ''' </summary>
+    Public Property AppointmentTime As DateTime
+    Public Property AppointmentTimeUTC As DateTime?
+    Public Property AppointmentPickupTime As DateTime?
+    Public Property AppointmentPickupTimeUTC As DateTime?
+    Public Property AppointmentDateOpened As DateTime?
+    ''' <summary>
+    ''' Created with each instance, so lines can be added without a null check.
+    ''' </summary>
+    Public Property AppointmentRequestLines As New List(Of AppointmentRequest)
+    Public Property AppointmentLastUpdate As DateTime
+    Public Property AppointmentStatus As String
+    Public Property AppointmentNotes As String
+    Public Property AppointmentSource As String
+    Public Property AppointmentPendingRequest As Boolean
+    Public Property AppointmentCheckedIn As Boolean
+    Public Property AppointmentConfirmed As Boolean
+    Public Property AppointmentLeadRef As String = String.Empty
+    Public Property AppointmentNotifyType As String = String.Empty
+    Public Property AppointmentTag As String = String.Empty
 
     ''' <summary>
-    ''' Not created by the constructor, so Items is Nothing until assigned.
+    ''' Nothing when the appointment carries no alternate start address.
     ''' </summary>
-    Public Property Items As List(Of AppointmentContactVehicle)
+    Public Property AppointmentAlternateStartAddress As AlternateAddress = Nothing
+    Public Property AppointmentAlternateEndAddress As AlternateAddress = Nothing
+
+    Public Property ContactId As Guid
+    Public Property ContactCode As String = ""
+    Public Property ContactLastName As String = ""
+    Public Property ContactFirstName As String = ""
+    Public Property ContactSalutation As String = ""
+    Public Property ContactMiddleName As String = ""
+    Public Property ContactContactName As String = ""
+    Public Property ContactIsInactive As Boolean?
+    Public Property ContactIsBusiness As Boolean?
+
+    Public Property ContactApartmentNumber As String = ""
+    Public Property ContactAddress As String = ""
+    Public Property ContactCity As String = ""
+    Public Property ContactCounty As String = ""
+    Public Property ContactState As String = ""
+    Public Property ContactZipCode As String = ""
+    Public Property ContactBusinessPhone As String = ""
+    Public Property ContactHomePhone As String = ""
+    Public Property ContactCellPhone As String = ""
+    Public Property ContactFaxNumber As String = ""
+
+    Public Property ContactEmailAddress As String = ""
+    Public Property ContactNotes As String = ""
+    Public Property ContactCriticalMemo As String = ""
+    Public Property ContactBirthDate As Date?
+    Public Property ContactGender As String = ""
+    Public Property ContactDriverLicense As String = ""
+    ''' <summary>
+    ''' Each new record gets its own empty list, so instances never share a list.
+    ''' </summary>
+    Public Property ContactPreferredContactMethods As New List(Of String)
+    Public Property ContactCommunicationPreferences As New ContactCommunicationPreference
+    Public Property ContactSalesRepRef As Guid = Guid.Empty
+    Public Property ContactLanguage As String = ""
+
+    Public Property VehicleId As Guid
+    Public Property VehicleStockNumber As String = ""
+    Public Property VehicleVIN As String = ""
+    Public Property VehicleLicenseNumber As String = ""
+    Public Property VehicleFleetNumber As String = ""
+    Public Property VehicleStatus As String = ""
+    Public Property VehicleModelNumber As String = ""
+    Public Property VehicleMake As String = ""
+    Public Property VehicleModel As String = ""
+    Public Property VehicleTrim As String = ""
+    Public Property VehicleType As String = ""
+    Public Property VehicleYear As String = ""
+    Public Property VehicleOdometer As Integer = 0
+    ''' <summary>
+    ''' Each record gets its own VehicleColor, so changing one record's color does not affect
+    ''' another.
+    ''' </summary>
+    Public Property VehicleExteriorColor As New VehicleColor
+    Public Property VehicleInteriorColor As New VehicleColor
+    Public Property VehicleEngine As String = ""
+    Public Property VehicleCylinders As String = ""
+    Public Property VehicleTransmission As String = ""
+    ''' <summary>
+    ''' Has no initializer, so unlike its neighbours it starts as Nothing.
+    ''' </summary>
+    Public Property VehicleFuel As String
+    Public Property VehicleInServiceDate As DateTime?
+    Public Property VehicleLastServiceDate As DateTime?
+    Public Property VehicleLastServiceMileage As Integer = 0
+    Public Property VehicleNotes As String = ""
+    Public Property VehicleCriticalMemo As String = ""
+
 End Class
